@@ -47,11 +47,6 @@ Public Class LicenseTests
         Return IO.File.ReadAllText(mLogPath)
     End Function
 
-    ''' <summary>Calls a Private event handler of the form.</summary>
-    Private Shared Sub CallHandler(pForm As Form, pHandler As String)
-        pForm.GetType().GetMethod(pHandler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(pForm, New Object() {Nothing, EventArgs.Empty})
-    End Sub
-
     ''' <summary>Writes a value into CLicense's own table, as a stored licence would hold it.</summary>
     Private Sub SetLicenseColumn(pColumn As String, pValue As String)
         mLicense.SetLastUse()
@@ -96,12 +91,12 @@ Public Class LicenseTests
         Dim dialog As New Practice2.DialogAbout
         StartStandIn()
         dialog.TextBoxPassCode.Text = "1234-5678"
-        CallHandler(dialog, "ButtonRegist_Click")
+        CallPrivate(dialog, "ButtonRegist_Click", Nothing, EventArgs.Empty)
         Assert.Equal("The pass code is wrong.", dialog.LabelRegistResult.Text)
         Assert.Contains("license" & vbTab & "app=Practice" & vbTab & "pass=1234-5678" & vbTab & "pc=" & mLicense.PCId, StandInLog())
         Assert.Contains("kind=Error" & vbTab & "message=License Regist Pass Code False 1234-5678", StandInLog())
         StopStandIn()
-        CallHandler(dialog, "ButtonRegist_Click")
+        CallPrivate(dialog, "ButtonRegist_Click", Nothing, EventArgs.Empty)
         Assert.Equal("No network. Please connect this PC to the internet.", dialog.LabelRegistResult.Text)
         dialog.Dispose()
     End Sub
@@ -112,14 +107,14 @@ Public Class LicenseTests
         Dim logger As New Practice2.CLogger(mLicense, mCon, Practice2.CLogger.AppCodeType.Practice)
         StartStandIn()
         Assert.True(Practice2.CNetwork.IsInternetConnected())
-        CallHandler(form, "TimerPostStatus_Tick")
+        CallPrivate(form, "TimerPostStatus_Tick", Nothing, EventArgs.Empty)
         Assert.Equal(Drawing.Color.Green, form.TextBoxNetStatus.BackColor)
         logger.PostExceptionLog("UpdateView1", "bad value")
         Assert.Contains("status" & vbTab & "app=Practice" & vbTab & "pc=" & mLicense.PCId & vbTab & "kind=PG" & vbTab & "message=RUN", StandInLog())
         Assert.Contains("exception" & vbTab & "app=Practice" & vbTab & "pc=" & mLicense.PCId & vbTab & "kind=UpdateView1" & vbTab & "message=bad value", StandInLog())
         StopStandIn()
         Assert.False(Practice2.CNetwork.IsInternetConnected())
-        CallHandler(form, "TimerPostStatus_Tick")
+        CallPrivate(form, "TimerPostStatus_Tick", Nothing, EventArgs.Empty)
         Assert.Equal(Drawing.Color.Red, form.TextBoxNetStatus.BackColor)
         logger.PostExceptionLog("UpdateView1", "bad value")
         form.Dispose()
@@ -130,11 +125,11 @@ Public Class LicenseTests
         Dim form As New Practice2.FormMain
         StartStandIn("Lap timing & more", "Second message")
         form.TimerADMessage.Start()
-        CallHandler(form, "TimerADMessage_Tick")
+        CallPrivate(form, "TimerADMessage_Tick", Nothing, EventArgs.Empty)
         Assert.Equal("Lap timing & more", form.TextBoxMarquee.Text)
-        CallHandler(form, "TimerADMessage_Tick")
+        CallPrivate(form, "TimerADMessage_Tick", Nothing, EventArgs.Empty)
         Assert.Equal("Second message", form.TextBoxMarquee.Text)
-        CallHandler(form, "TimerADMessage_Tick")
+        CallPrivate(form, "TimerADMessage_Tick", Nothing, EventArgs.Empty)
         Assert.False(form.TimerADMessage.Enabled)
         Assert.Contains("message" & vbTab & "app=Practice" & vbTab & "culture=" & Globalization.CultureInfo.CurrentCulture.Name, StandInLog())
         StopStandIn()

@@ -1,6 +1,3 @@
-Imports System.Data.SQLite
-Imports TimingBoardHD
-
 Public Class BoardTests
     ' Each driver is first on another key (ms): A best lap, B average, C best three-lap run.
     Private ReadOnly mRows() As String = {"1,SS,A,60000,70000,69000,1", "2,SS,B,61000,62000,63000,1", "3,YT,C,62000,65000,61500,1"}

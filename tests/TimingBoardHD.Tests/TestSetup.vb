@@ -1,6 +1,3 @@
-Imports System.Data.SQLite
-Imports System.Reflection
-Imports TimingBoardHD
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>Shared helpers: lap2.db beside TimingBoardHD.exe, the board shown on it, private members.</summary>

@@ -103,11 +103,6 @@ Public Class FormJobTests
         Assert.Empty(mErrors)
     End Sub
 
-    Private Shared Function MsgText(pForm As Form) As String
-        Dim field As Reflection.FieldInfo = pForm.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        Return If(field Is Nothing, "", CStr(field.GetValue(pForm)))
-    End Function
-
     Private Shared Function Password(pText As String) As Action(Of Form)
         Return Sub(f)
                    Dim d As Practice2.DialogConfigPasswd = CType(f, Practice2.DialogConfigPasswd)

@@ -37,6 +37,12 @@ Friend Module TestHelper
         End While
     End Sub
 
+    ''' <summary>The text of a MessageBox window (Mono's), "" for another window.</summary>
+    Function MsgText(pForm As Form) As String
+        Dim field As Reflection.FieldInfo = pForm.GetType().GetField("msgbox_text", AllMembers)
+        Return If(field Is Nothing, "", CStr(field.GetValue(pForm)))
+    End Function
+
     ''' <summary>
     ''' Answers every modal window (a MessageBox) with pAnswer from a timer, keeping its text.
     ''' Dispose the timer when done.
@@ -48,8 +54,7 @@ Friend Module TestHelper
             Sub()
                 For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Visible AndAlso x.Modal AndAlso Not answered.Contains(x)).ToList()
                     answered.Add(f)
-                    Dim field As Reflection.FieldInfo = f.GetType().GetField("msgbox_text", AllMembers)
-                    pTexts.Add(If(field Is Nothing, f.Name, CStr(field.GetValue(f))))
+                    pTexts.Add(If(f.GetType().GetField("msgbox_text", AllMembers) Is Nothing, f.Name, MsgText(f)))
                     f.DialogResult = pAnswer
                 Next
             End Sub

@@ -1,7 +1,9 @@
 ' STAND-IN for the chart control of System.Windows.Forms.DataVisualization.
 ' Mono ships that library as a shell that throws NotImplementedException, and no served package
 ' replaces it. This holds only the members that Practice2's FormMain uses, keeps the chart's data
-' for real, and draws it plainly: each series as a line or as points inside the axis range.
+' for real, and draws it plainly: each series as a line or as points inside the axis range, and,
+' where the chart has a legend, each series' name in its colour. Like the real control, it repaints
+' itself when its series, points or axis limits change.
 
 Namespace System.Windows.Forms.DataVisualization.Charting
 
@@ -33,6 +35,19 @@ Namespace System.Windows.Forms.DataVisualization.Charting
     Public Class NamedCollection(Of T As NamedElement)
         Inherits Collection(Of T)
 
+        ' The chart that shows the elements, Nothing for one that repaints nothing.
+        Friend Owner As Control
+
+        Protected Overrides Sub InsertItem(index As Integer, item As T)
+            MyBase.InsertItem(index, item)
+            item.Attach(Owner)
+        End Sub
+
+        Protected Overrides Sub ClearItems()
+            MyBase.ClearItems()
+            Owner?.Invalidate()
+        End Sub
+
         Default Public Overloads ReadOnly Property Item(pName As String) As T
             Get
                 For Each element As T In Me
@@ -45,6 +60,11 @@ Namespace System.Windows.Forms.DataVisualization.Charting
 
     Public Class NamedElement
         Public Property Name As String = ""
+
+        ' Joins the element to the chart that shows it, and repaints that chart.
+        Friend Overridable Sub Attach(pOwner As Control)
+            pOwner?.Invalidate()
+        End Sub
     End Class
 
     Public Class Grid
@@ -64,9 +84,41 @@ Namespace System.Windows.Forms.DataVisualization.Charting
     End Class
 
     Public Class Axis
-        Public Property Minimum As Double = Double.NaN
-        Public Property Maximum As Double = Double.NaN
+        Friend Owner As Control
+        Private mMinimum As Double = Double.NaN
+        Private mMaximum As Double = Double.NaN
+        Private mInterval As Double
+
+        Public Property Minimum As Double
+            Get
+                Return mMinimum
+            End Get
+            Set(value As Double)
+                mMinimum = value
+                Owner?.Invalidate()
+            End Set
+        End Property
+
+        Public Property Maximum As Double
+            Get
+                Return mMaximum
+            End Get
+            Set(value As Double)
+                mMaximum = value
+                Owner?.Invalidate()
+            End Set
+        End Property
+
         Public Property Interval As Double
+            Get
+                Return mInterval
+            End Get
+            Set(value As Double)
+                mInterval = value
+                Owner?.Invalidate()
+            End Set
+        End Property
+
         Public Property IntervalType As DateTimeIntervalType
         Public Property IsReversed As Boolean
         Public Property IsStartedFromZero As Boolean = True
@@ -98,6 +150,12 @@ Namespace System.Windows.Forms.DataVisualization.Charting
         Public ReadOnly Property AxisX As New Axis
         Public ReadOnly Property AxisY As New Axis
         Public ReadOnly Property Position As New ElementPosition
+
+        Friend Overrides Sub Attach(pOwner As Control)
+            AxisX.Owner = pOwner
+            AxisY.Owner = pOwner
+            MyBase.Attach(pOwner)
+        End Sub
     End Class
 
     Public Class Legend
@@ -111,6 +169,18 @@ Namespace System.Windows.Forms.DataVisualization.Charting
 
     Public Class DataPointCollection
         Inherits Collection(Of DataPoint)
+
+        Friend Owner As Control
+
+        Protected Overrides Sub InsertItem(index As Integer, item As DataPoint)
+            MyBase.InsertItem(index, item)
+            Owner?.Invalidate()
+        End Sub
+
+        Protected Overrides Sub ClearItems()
+            MyBase.ClearItems()
+            Owner?.Invalidate()
+        End Sub
 
         Public Overloads Function Add(ParamArray pY As Double()) As DataPoint
             Dim point As New DataPoint With {.XValue = Count + 1, .YValues = pY}
@@ -133,6 +203,11 @@ Namespace System.Windows.Forms.DataVisualization.Charting
         Public Property LegendText As String = ""
         Public Property XValueType As ChartValueType
         Public ReadOnly Property Points As New DataPointCollection
+
+        Friend Overrides Sub Attach(pOwner As Control)
+            Points.Owner = pOwner
+            MyBase.Attach(pOwner)
+        End Sub
     End Class
 
     Public Class SeriesCollection
@@ -159,6 +234,8 @@ Namespace System.Windows.Forms.DataVisualization.Charting
         Public Sub New()
             DoubleBuffered = True
             BackColor = Color.White
+            ChartAreas.Owner = Me
+            Series.Owner = Me
         End Sub
 
         Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
@@ -167,10 +244,12 @@ Namespace System.Windows.Forms.DataVisualization.Charting
         Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
         End Sub
 
-        ' Draws the first chart area: a frame, and every series scaled into the axis ranges.
+        ' Draws the first chart area: a frame, and every series scaled into the axis ranges. With a
+        ' legend, the series' names stand in a column right of the frame.
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
             MyBase.OnPaint(e)
-            Dim frame As New Rectangle(30, 10, Math.Max(Width - 40, 1), Math.Max(Height - 30, 1))
+            Dim legendWidth As Integer = If(Legends.Count > 0, 120, 0)
+            Dim frame As New Rectangle(30, 10, Math.Max(Width - 40 - legendWidth, 1), Math.Max(Height - 30, 1))
             e.Graphics.DrawRectangle(Pens.Gray, frame)
             If ChartAreas.Count = 0 Then Exit Sub
             Dim area As ChartArea = ChartAreas(0)
@@ -183,6 +262,11 @@ Namespace System.Windows.Forms.DataVisualization.Charting
                 Dim drawn = Series(i).Points.Select(Function(p) New PointF(
                     CSng(frame.Left + (p.XValue - xRange(0)) / (xRange(1) - xRange(0)) * frame.Width),
                     CSng(frame.Top + If(area.AxisY.IsReversed, p.YValues(0) - yRange(0), yRange(1) - p.YValues(0)) / (yRange(1) - yRange(0)) * frame.Height))).ToArray()
+                If legendWidth > 0 Then
+                    Using brush As New SolidBrush(mColors(i Mod mColors.Length))
+                        e.Graphics.DrawString(If(Series(i).LegendText = "", Series(i).Name, Series(i).LegendText), Font, brush, frame.Right + 10, frame.Top + i * (Font.Height + 2))
+                    End Using
+                End If
                 Using pen As New Pen(mColors(i Mod mColors.Length), 2)
                     If Series(i).ChartType = SeriesChartType.Line AndAlso drawn.Length > 1 Then
                         e.Graphics.DrawLines(pen, drawn)

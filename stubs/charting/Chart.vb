@@ -41,6 +41,7 @@ Namespace System.Windows.Forms.DataVisualization.Charting
         Protected Overrides Sub InsertItem(index As Integer, item As T)
             MyBase.InsertItem(index, item)
             item.Attach(Owner)
+            Owner?.Invalidate()
         End Sub
 
         Protected Overrides Sub ClearItems()
@@ -61,9 +62,8 @@ Namespace System.Windows.Forms.DataVisualization.Charting
     Public Class NamedElement
         Public Property Name As String = ""
 
-        ' Joins the element to the chart that shows it, and repaints that chart.
+        ' Joins the element's parts to the chart that shows it, so that their changes repaint it.
         Friend Overridable Sub Attach(pOwner As Control)
-            pOwner?.Invalidate()
         End Sub
     End Class
 
@@ -154,7 +154,6 @@ Namespace System.Windows.Forms.DataVisualization.Charting
         Friend Overrides Sub Attach(pOwner As Control)
             AxisX.Owner = pOwner
             AxisY.Owner = pOwner
-            MyBase.Attach(pOwner)
         End Sub
     End Class
 
@@ -206,7 +205,6 @@ Namespace System.Windows.Forms.DataVisualization.Charting
 
         Friend Overrides Sub Attach(pOwner As Control)
             Points.Owner = pOwner
-            MyBase.Attach(pOwner)
         End Sub
     End Class
 

@@ -332,14 +332,17 @@ Public Class FormMain
             System.GC.Collect()
 
 
-            ' DirtyFlg is cleared only after a full refresh succeeds. An exception skips the
-            ' reset, so the refresh is tried again on the next tick.
+            ' DirtyFlg is cleared only after a full refresh succeeds. A ranking refresh that is
+            ' skipped or fails, and any exception here, skip the reset, so the refresh is tried
+            ' again on the next tick.
             If mDecoder.DirtyFlg = False Then
                 Exit Sub
             End If
 
 
-            UpdateView1()
+            If UpdateView1() = False Then
+                Exit Sub
+            End If
 
             ' While the selected driver is running ("R"), sessions and chart are reloaded on every
             ' dirty tick. dataGridUpdateLast allows exactly one more reload after the run ends, so
@@ -511,7 +514,10 @@ Public Class FormMain
     End Sub
 
 
-    Private Sub UpdateView1()
+    ''' <summary>
+    ''' True once the ranking is refreshed; False when the refresh is skipped or fails.
+    ''' </summary>
+    Private Function UpdateView1() As Boolean
         Dim selectedTPNum As String
         Dim firstRowIndex As String
 
@@ -527,7 +533,7 @@ Public Class FormMain
             ' A refresh is skipped while the user drags the vertical scroll bar, because rebinding
             ' would move the thumb out from under the mouse.
             If CheckCapturedView1() Then
-                Exit Sub
+                Return False
             End If
 
 
@@ -544,7 +550,7 @@ Public Class FormMain
 
             ' CStr of a missing selection gives Nothing, and then nothing is queried.
             If classstr Is Nothing Then
-                Exit Sub
+                Return False
             End If
 
             ' Times are stored in milliseconds and divided by 1000 for seconds. R is 'R' only when
@@ -754,11 +760,13 @@ Public Class FormMain
             End If
 
             LabelDriverCount.Text = CStr(dataTable1.Rows.Count)
+            Return True
 
         Catch ex As Exception
             mLogger.PostExceptionLog("UpdateView1", ex.Message)
+            Return False
         End Try
-    End Sub
+    End Function
 
     Private Sub UpdateView2(ByVal pTPNum As String)
         Dim selectStr As String
@@ -1035,7 +1043,8 @@ Public Class FormMain
                     If CType(.Rows(i)("Stat"), String) = "NG" Then
                         DataGridView3("Lap", i).Style = style
                         DataGridView3("Time", i).Style = style
-                        DataGridView3("LapTime", i).Style = style
+                        ' A copy of its own, so that UpdateView3MissCheck recolours this cell alone.
+                        DataGridView3("LapTime", i).Style = style.Clone()
                     End If
 
                 Next
@@ -1064,7 +1073,12 @@ Public Class FormMain
             With dataTable2
                 For i = 0 To .Rows.Count - 1
                     bestLapWork = CType(.Rows(i)("BestLap"), Double)
-                    aveLapWork = CType(.Rows(i)("AveLap"), Double)
+                    ' A session with no average lap is left out of the average series as an outlier is.
+                    If .Rows(i)("AveLap") Is System.DBNull.Value Then
+                        aveLapWork = My.Settings.lapMax
+                    Else
+                        aveLapWork = CType(.Rows(i)("AveLap"), Double)
+                    End If
                     cont3Work = CType(.Rows(i)("Cont3"), Double)
                     If My.Settings.AddInfo = 0 Then
                         ' Sessions whose best or comparison value reaches lapMax are left out so

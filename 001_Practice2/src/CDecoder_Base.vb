@@ -78,7 +78,7 @@ Public Class CDecoder_Base
 
     Public RaceMode As RaceModeType = RaceModeType.None
     Public RaceStatus As RaceStatusType = RaceStatusType.rsStandby
-    Public SartMode As StartModeType = StartModeType.smStagger
+    Public StartMode As StartModeType = StartModeType.smStagger
     Public RaceTime As Integer
     Public RaceLaps As Integer
     Public NowLaps As Integer

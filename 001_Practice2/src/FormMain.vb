@@ -19,7 +19,7 @@ Public Class FormMain
     Private mLicense As New CLicense(mDecoder.DBConnectionLap, CLicense.AppCodeType.Practice)
     Private mLogger As New CLogger(mLicense, mDecoder.DBConnectionLap, CLogger.AppCodeType.Practice)
     Private mPCInfo As New CPCInfo
-    Private mAddMgs As New CAddMsg(mPCInfo.CurrentCultureName, CAddMsg.AppCodeType.Practice)
+    Private mAddMsg As New CAddMsg(mPCInfo.CurrentCultureName, CAddMsg.AppCodeType.Practice)
 
     Dim dataTable1 As New DataTable
     Dim dataTable2 As New DataTable
@@ -108,7 +108,7 @@ Public Class FormMain
         End If
 
         TextBoxMarquee.ForeColor = Color.White
-        TextBoxMarquee.Text = mAddMgs.GetStartupMessage
+        TextBoxMarquee.Text = mAddMsg.GetStartupMessage
 
         ' Upgrade carries settings over from an earlier settings store on the first run. Saving
         ' the cleared flag makes this happen once.
@@ -436,7 +436,7 @@ Public Class FormMain
                     End Select
                 Case CDecoder_Base.RaceModeType.LAP
 
-                    Select Case mDecoder.SartMode
+                    Select Case mDecoder.StartMode
                         Case CDecoder_Base.StartModeType.smStagger
                             Select Case mDecoder.RaceStatus
                                 Case CDecoder_Base.RaceStatusType.rsStandby
@@ -1433,7 +1433,7 @@ Public Class FormMain
     Private Sub TimerADMessage_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerADMessage.Tick
         Dim tmpStr As String
 
-        tmpStr = mAddMgs.GetADMessage
+        tmpStr = mAddMsg.GetADMessage
 
         ' An empty message ends the rotation until the next start.
         If tmpStr = "" Then

@@ -160,7 +160,7 @@ Public Class FormMain
 
     Private Sub InitItems()
 
-        ComboBoxBestLapChartRange.Text = CStr(10)
+        ComboBoxBestLapChartRange.Text = "10"
 
         '最速ラップタブ初期化
         ComboBoxBestLapDateSelect.Text = "< Today >"
@@ -348,8 +348,7 @@ Public Class FormMain
             ' dirty tick. dataGridUpdateLast allows exactly one more reload after the run ends, so
             ' the finished session's final figures are shown.
             If DataGridView1.SelectedRows.Count > 0 Then
-                Dim tmp As String = DataGridView1.SelectedRows(0).Cells("R").Value.ToString
-                If tmp = "R" Then
+                If DataGridView1.SelectedRows(0).Cells("R").Value.ToString = "R" Then
                     UpdateView2(CType(DataGridView1.SelectedRows(0).Cells("TPNum").Value, String))
                     UpdateChartLap2()
                     dataGridUpdateLast = True
@@ -373,8 +372,7 @@ Public Class FormMain
             ' In the session grid, R holds run_flg, and "1" marks the session still in progress,
             ' whose lap list keeps growing.
             If DataGridView2.SelectedRows.Count > 0 Then
-                Dim tmp As String = DataGridView2.SelectedRows(0).Cells("R").Value.ToString
-                If tmp = "1" Then
+                If DataGridView2.SelectedRows(0).Cells("R").Value.ToString = "1" Then
                     UpdateView3(CType(DataGridView2.SelectedRows(0).Cells("session_id").Value, String))
                     UpdateChartLap3()
                 End If
@@ -519,7 +517,7 @@ Public Class FormMain
     ''' </summary>
     Private Function UpdateView1() As Boolean
         Dim selectedTPNum As String
-        Dim firstRowIndex As String
+        Dim firstRowIndex As Integer
 
 
         Dim selectStr1 As String
@@ -537,15 +535,15 @@ Public Class FormMain
             End If
 
 
-            Dim tmp As Object = ComboBoxMainClassSelect.SelectedItem
+            Dim selectedItem As Object = ComboBoxMainClassSelect.SelectedItem
             Dim classstr As String
 
 
             'プレクラスコンボボックス未選択
-            If TypeOf tmp Is DBNull Then
+            If TypeOf selectedItem Is DBNull Then
                 classstr = "< ALL >"
             Else
-                classstr = CStr(tmp)
+                classstr = CStr(selectedItem)
             End If
 
             ' CStr of a missing selection gives Nothing, and then nothing is queried.
@@ -619,9 +617,9 @@ Public Class FormMain
             If DataGridView1.SelectedRows.Count > 0 Then
                 selectedTPNum = CType(DataGridView1.SelectedRows(0).Cells("TPNum").Value, String)
             Else
-                selectedTPNum = CStr(0)
+                selectedTPNum = "0"
             End If
-            firstRowIndex = CType(DataGridView1.FirstDisplayedScrollingRowIndex, String)
+            firstRowIndex = DataGridView1.FirstDisplayedScrollingRowIndex
 
 
             dataTable1.Rows.Clear()
@@ -664,7 +662,7 @@ Public Class FormMain
             ' The fixed columns plus 75 of slack come to 317. With Class, Driver and Team reset to
             ' 120 above, the total is 677 on every call. Cont3 and AveLap are not counted and are
             ' shown only when the grid is wider than that.
-            totalWidth = DataGridView1.Columns("TPNum").Width + DataGridView1.Columns("Run").Width + DataGridView1.Columns("Laps").Width + DataGridView1.Columns("BestLap").Width + DataGridView1.Columns("R").Width + CType(75, Integer)
+            totalWidth = DataGridView1.Columns("TPNum").Width + DataGridView1.Columns("Run").Width + DataGridView1.Columns("Laps").Width + DataGridView1.Columns("BestLap").Width + DataGridView1.Columns("R").Width + 75
             totalWidth = totalWidth + DataGridView1.Columns("Class").Width + DataGridView1.Columns("Driver").Width + DataGridView1.Columns("Team").Width
 
             ' With room to spare, the extra width is split in three across Class, Driver and Team,
@@ -711,17 +709,17 @@ Public Class FormMain
                     addWidth = DataGridView1.Width - (totalWidth - 55 - 120)
                     DataGridView1.Columns("Class").Visible = True
 
-                    DataGridView1.Columns("Class").Width = CType(DataGridView1.Columns("Team").Width, Integer)
-                    DataGridView1.Columns("Driver").Width = CType(DataGridView1.Columns("Team").Width, Integer)
+                    DataGridView1.Columns("Class").Width = DataGridView1.Columns("Team").Width
+                    DataGridView1.Columns("Driver").Width = DataGridView1.Columns("Team").Width
                     DataGridView1.Columns("Team").Visible = True
-                    DataGridView1.Columns("Team").Width = CType((addWidth), Integer)
+                    DataGridView1.Columns("Team").Width = addWidth
                 ElseIf DataGridView1.Width > (totalWidth - 55 - 120 - 120) Then
                     Dim addWidth As Integer
                     addWidth = DataGridView1.Width - (totalWidth - 55 - 120 - 120)
                     DataGridView1.Columns("Class").Visible = True
 
                     DataGridView1.Columns("Class").Width = addWidth
-                    DataGridView1.Columns("Driver").Width = CType(DataGridView1.Columns("Team").Width, Integer)
+                    DataGridView1.Columns("Driver").Width = DataGridView1.Columns("Team").Width
                     DataGridView1.Columns("Team").Visible = False
                 Else
                     Dim addWidth As Integer
@@ -756,7 +754,7 @@ Public Class FormMain
 
             ' The old scroll position is restored only if it still falls inside the new row count.
             If firstRowIndex >= 0 And firstRowIndex < DataGridView1.Rows.Count Then
-                DataGridView1.FirstDisplayedScrollingRowIndex = CType(firstRowIndex, Integer)
+                DataGridView1.FirstDisplayedScrollingRowIndex = firstRowIndex
             End If
 
             LabelDriverCount.Text = CStr(dataTable1.Rows.Count)
@@ -884,7 +882,6 @@ Public Class FormMain
         Dim selectedIndex As Integer
         Dim firstRowIndex As Integer
 
-        Dim previousReccount As Integer
 
 
         Try
@@ -902,9 +899,7 @@ Public Class FormMain
             If DataGridView3.SelectedRows.Count > 0 Then
                 selectedIndex = DataGridView3.SelectedRows(0).Index
             End If
-            firstRowIndex = CType(DataGridView3.FirstDisplayedScrollingRowIndex, Integer)
-
-            previousReccount = dataTable3.Rows.Count
+            firstRowIndex = DataGridView3.FirstDisplayedScrollingRowIndex
 
             dataTable3.Rows.Clear()
             da3.Fill(dataTable3)
@@ -921,37 +916,37 @@ Public Class FormMain
             ' and 31.000.
             For i = 1 To dataTable3.Rows.Count - 1
                 sumLap = sumLap + CType(dataTable3.Rows(i)("LapTime"), Double)
-                dataTable3.Rows(i)("AveLap") = CType(sumLap / CType(dataTable3.Rows(i)("Lap"), Double), Double).ToString("0.000")
+                dataTable3.Rows(i)("AveLap") = (sumLap / CType(dataTable3.Rows(i)("Lap"), Double)).ToString("0.000")
 
             Next
 
             ' Cont3 is the best average of three consecutive laps seen so far. All four slots
             ' start at 999.999 so the first windows cannot beat a real one. With laps 30, 31 and
             ' 29, Cont3 reads 676.666, then 353.666, then 30.000.
+            Dim bestCont3 As Double = 999.999
             Dim lap1 As Double = 999.999
             Dim lap2 As Double = 999.999
             Dim lap3 As Double = 999.999
-            Dim lap4 As Double = 999.999
 
             For i = 1 To dataTable3.Rows.Count - 1
-                lap4 = lap3
                 lap3 = lap2
+                lap2 = lap1
                 ' An NG lap has 999.999 added, so any three-lap window that contains it can never
                 ' become the best.
                 If CType(dataTable3.Rows(i)("Stat"), String) = "OK" Then
-                    lap2 = CType(dataTable3.Rows(i)("LapTime"), Double)
+                    lap1 = CType(dataTable3.Rows(i)("LapTime"), Double)
                 Else
-                    lap2 = CType(dataTable3.Rows(i)("LapTime") + 999.999, Double)
+                    lap1 = CType(dataTable3.Rows(i)("LapTime") + 999.999, Double)
                 End If
 
-                ' lap1 only ever goes down, so each row shows the best window up to and including
-                ' that lap.
-                If lap1 > ((lap2 + lap3 + lap4) / 3) Then
-                    lap1 = (lap2 + lap3 + lap4) / 3
+                ' bestCont3 only ever goes down, so each row shows the best window up to and
+                ' including that lap.
+                If bestCont3 > ((lap1 + lap2 + lap3) / 3) Then
+                    bestCont3 = (lap1 + lap2 + lap3) / 3
 
                 End If
 
-                dataTable3.Rows(i)("cont3") = CType(lap1, Double).ToString("0.000")
+                dataTable3.Rows(i)("cont3") = bestCont3.ToString("0.000")
 
             Next
 
@@ -1030,12 +1025,9 @@ Public Class FormMain
                 column.SortMode = DataGridViewColumnSortMode.NotSortable
             Next
 
-            Dim fontStyle As Drawing.FontStyle
             Dim style As New DataGridViewCellStyle
 
-            fontStyle = DataGridView3.Font.Style Or FontStyle.Strikeout
-
-            style.Font = New Font(DataGridView3.Font, fontStyle)
+            style.Font = New Font(DataGridView3.Font, DataGridView3.Font.Style Or FontStyle.Strikeout)
 
             ' NG laps are struck through. This relies on grid row i showing table row i.
             With dataTable3
@@ -1107,8 +1099,8 @@ Public Class FormMain
         Dim i As Integer
         Dim avLap As Double
         Dim bestLapTime As Double
-        Dim sigemaWork As Double
-        Dim phai As Double
+        Dim squareSum As Double
+        Dim deviation As Double
 
 
         Try
@@ -1162,13 +1154,13 @@ Public Class FormMain
             With dataTable3
                 For i = 1 To .Rows.Count - 1
                     ChartLap3.Series.Item(0).Points.Add(.Rows(i)("LapTime"))
-                    sigemaWork = sigemaWork + ((.Rows(i)("LapTime") - avLap) * (.Rows(i)("LapTime") - avLap))
+                    squareSum = squareSum + ((.Rows(i)("LapTime") - avLap) * (.Rows(i)("LapTime") - avLap))
                 Next
             End With
             '標準偏差
-            phai = Math.Sqrt(sigemaWork / (dataTable3.Rows.Count - 1))
+            deviation = Math.Sqrt(squareSum / (dataTable3.Rows.Count - 1))
 
-            UpdateView3MissCheck(phai, avLap)
+            UpdateView3MissCheck(deviation, avLap)
         Catch ex As Exception
             mLogger.PostExceptionLog("UpdateChartLap3", ex.Message)
 
@@ -1181,11 +1173,11 @@ Public Class FormMain
     ''' average plus 10%. Red is tested second so it wins. With average 30 and deviation 0.8, 30.9
     ''' is pink and 33.1 is red.
     ''' </summary>
-    Sub UpdateView3MissCheck(pPhai As Double, pAvLap As Double)
+    Sub UpdateView3MissCheck(pDeviation As Double, pAvLap As Double)
 
         With dataTable3
             For i = 1 To .Rows.Count - 1
-                If .Rows(i)("LapTime") > pAvLap + pPhai Then
+                If .Rows(i)("LapTime") > pAvLap + pDeviation Then
                     DataGridView3.Item(3, i).Style.BackColor = Color.Pink
                 End If
 
@@ -1420,9 +1412,8 @@ Public Class FormMain
         ' The session whose best lap equals the driver's overall best in the ranking grid is
         ' marked yellow.
         If CType(sender, DataGridView).Columns(e.ColumnIndex).Name = "BestLap" AndAlso TypeOf e.Value Is Double Then
-            Dim tmp As Double = CType(e.Value, Double)
             If DataGridView1.SelectedRows(0).Cells("BestLap").Value IsNot System.DBNull.Value Then
-                If CType(tmp, Object) = DataGridView1.SelectedRows(0).Cells("BestLap").Value Then
+                If e.Value = DataGridView1.SelectedRows(0).Cells("BestLap").Value Then
                     e.CellStyle.BackColor = Color.Yellow
                 End If
             End If
@@ -1431,17 +1422,17 @@ Public Class FormMain
     End Sub
 
     Private Sub TimerADMessage_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerADMessage.Tick
-        Dim tmpStr As String
+        Dim message As String
 
-        tmpStr = mAddMsg.GetADMessage
+        message = mAddMsg.GetADMessage
 
         ' An empty message ends the rotation until the next start.
-        If tmpStr = "" Then
+        If message = "" Then
             TimerADMessage.Stop()
         Else
 
             TextBoxMarquee.ForeColor = Color.White
-            TextBoxMarquee.Text = tmpStr
+            TextBoxMarquee.Text = message
 
         End If
     End Sub
@@ -1814,7 +1805,7 @@ Public Class FormMain
 
             If DataGridView2.SelectedRows.Count > 0 Then
                 If My.Settings.lapMail = True Then
-                    If CBool(mDecoder.LapMailNow(CType(DataGridView2.SelectedRows(0).Cells("session_id").Value, Integer))) Then
+                    If mDecoder.LapMailNow(CType(DataGridView2.SelectedRows(0).Cells("session_id").Value, Integer)) Then
                         MsgBox(My.Resources.MainString13, MsgBoxStyle.Information, "Lap Mail")
                     Else
                         MsgBox(My.Resources.MainString14 + vbCr + My.Resources.MainString15, MsgBoxStyle.Information, "Lap Mail")
@@ -1867,14 +1858,14 @@ Public Class FormMain
     End Sub
 
     Private Sub ShowLapEdit()
-        Dim tmpTPNum As String
+        Dim selectedTPNum As String
 
         Try
 
             If DataGridView1.SelectedRows.Count > 0 Then
-                tmpTPNum = DataGridView1.SelectedRows(0).Cells("TPNum").Value.ToString()
+                selectedTPNum = DataGridView1.SelectedRows(0).Cells("TPNum").Value.ToString()
             Else
-                tmpTPNum = ""
+                selectedTPNum = ""
             End If
 
 
@@ -1897,10 +1888,10 @@ Public Class FormMain
                     'トップ１の更新　DataGridView1
                     UpdateView1()
 
-                    SearchView1(tmpTPNum)
+                    SearchView1(selectedTPNum)
 
                     'ID選択　を更新
-                    UpdateView2(tmpTPNum)
+                    UpdateView2(selectedTPNum)
                     UpdateChartLap2()
 
                     'selected id を更新

@@ -415,7 +415,7 @@ Partial Class FormMain
         'ContextMenuStripDataGridView2
         '
         Me.ContextMenuStripDataGridView2.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuMailSend})
-        Me.ContextMenuStripDataGridView2.Name = "ContextMenuStripDataGridView3"
+        Me.ContextMenuStripDataGridView2.Name = "ContextMenuStripDataGridView2"
         Me.ContextMenuStripDataGridView2.Size = New System.Drawing.Size(151, 26)
         '
         'ToolStripMenuMailSend

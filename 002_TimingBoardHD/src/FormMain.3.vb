@@ -22,15 +22,15 @@ Partial Public Class FormMain
     End Sub
 
     Private Sub GetResult(ByVal pClassName As String)
-        Dim strDataCondtion As String
+        Dim strDataCondition As String
         If TodayDataOnly Then
             ' This compares text, so session_start_time must be stored as "yyyy-MM-dd HH:mm:ss"
             ' for the comparison to follow date order. The cut-off uses the local clock. It is
             ' strictly greater than midnight, so a session starting at exactly 00:00:00 is left
             ' out.
-            strDataCondtion = "and session_h.session_start_time > '" & Now.ToString("yyyy-MM-dd") & " 00:00:00'"
+            strDataCondition = "and session_h.session_start_time > '" & Now.ToString("yyyy-MM-dd") & " 00:00:00'"
         Else
-            strDataCondtion = ""
+            strDataCondition = ""
         End If
         Dim strOrder As String = ""
         ' Each order key sorts ascending, so the shortest time ranks first. Speed sorts by BestLap
@@ -72,11 +72,11 @@ Partial Public Class FormMain
         If pClassName = "" Then
             ' "1=1" gives the date condition, which starts with "and", a clause to follow. An
             ' empty class name ranks every class together.
-            strData += "where 1=1 " + strDataCondtion + " group by session_h.tp_no order by " + strOrder
+            strData += "where 1=1 " + strDataCondition + " group by session_h.tp_no order by " + strOrder
         Else
             ' Filtering on m_tp.class drops rows with no m_tp match, so the left join acts like an
             ' inner join here.
-            strData += "where m_tp.class = @class " + strDataCondtion + " group by session_h.tp_no order by " + strOrder
+            strData += "where m_tp.class = @class " + strDataCondition + " group by session_h.tp_no order by " + strOrder
         End If
         Dim da As New SQLiteDataAdapter(strData, Connection)
         If pClassName <> "" Then

@@ -34,19 +34,19 @@ Partial Public Class FormMain
         If CurDispRow = 0 Then
             If DispMode = "class" Then
                 GetClass()
-                Dim pClassTable As DataTable = ClassTable
-                If pClassTable.Rows.Count = 0 Then
+                Dim classes As DataTable = ClassTable
+                If classes.Rows.Count = 0 Then
                     GetClassAll()
-                    pClassTable = ClassAllTable
+                    classes = ClassAllTable
                 End If
-                If pClassTable.Rows.Count = 0 Then
+                If classes.Rows.Count = 0 Then
                     BoardAllClear()
                     Exit Sub
                 End If
-                If CurrentClassNo > pClassTable.Rows.Count - 1 Then
+                If CurrentClassNo > classes.Rows.Count - 1 Then
                     CurrentClassNo = 0
                 End If
-                Me.LabelClassName.Text = pClassTable.Rows(CurrentClassNo)("class").ToString
+                Me.LabelClassName.Text = classes.Rows(CurrentClassNo)("class").ToString
                 GetResult(Me.LabelClassName.Text)
                 CurrentClassNo += 1
                 ' Each class stays on the board for a page time, not for one second.

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Issue 4: the lap rules of the decoder, fed through the stand-in into its own SerialConnect.
+''' The lap rules of the decoder, fed through the stand-in into its own SerialConnect.
 ''' </summary>
 Public Class DecoderTests
     Implements IDisposable

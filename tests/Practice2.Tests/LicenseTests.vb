@@ -1,5 +1,5 @@
 ''' <summary>
-''' Issue 5: licence rules and the jobs that use the web-service stand-in
+''' Licence rules and the parts that use the web-service stand-in
 ''' (stubs/webservice/webservice_standin.py), started per test on a free 127.0.0.1 port.
 ''' </summary>
 Public Class LicenseTests

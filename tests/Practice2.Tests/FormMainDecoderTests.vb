@@ -1,9 +1,9 @@
 ''' <summary>
-''' Issue 4: the jobs of the decoder as FormMain joins it. Each test feeds one running session of
+''' The decoder as FormMain joins it. Each test feeds one running session of
 ''' driver Alice (transponder 21) and noise samples through the stand-in into FormMain's decoder,
 ''' behind the licence check as FormMain_Load leaves it.
 ''' </summary>
-Public Class DecoderJobTests
+Public Class FormMainDecoderTests
     Implements IDisposable
 
     Private ReadOnly mForm As New Practice2.FormMain

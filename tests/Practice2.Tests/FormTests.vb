@@ -1,9 +1,9 @@
 ''' <summary>
-''' Issue 6: the jobs of the six forms, each through FormMain's own handler. The dialogs that the
+''' The six forms, each through FormMain's own handler. The dialogs that the
 ''' handlers open are answered by Answer's timer, which also closes anything unexpected so that
 ''' no test can wait for a click.
 ''' </summary>
-Public Class FormJobTests
+Public Class FormTests
     Implements IDisposable
 
     Private ReadOnly mForm As New Practice2.FormMain

@@ -283,19 +283,19 @@ Public Class FormMain
         '新しいDATAの取得
         '有効なコメントが追加されていればデータグリッドに追加する
 
-        Dim mMarquee As MarqueeData
-        Dim mPassingData As PassingDataForDisplay
+        Dim marquee As MarqueeData
+        Dim passingData As PassingDataForDisplay
 
         ' Both queues are emptied on the UI thread each tick, so every passing and message queued
         ' since the last tick is shown.
         While mDecoder.MarqueeQ.Count > 0
-            mMarquee = mDecoder.MarqueeQ.Dequeue()
-            AddMarquee(mMarquee)
+            marquee = mDecoder.MarqueeQ.Dequeue()
+            AddMarquee(marquee)
         End While
 
         While mDecoder.PassListQ.Count > 0
-            mPassingData = mDecoder.PassListQ.Dequeue()
-            PrintPassing(mPassingData)
+            passingData = mDecoder.PassListQ.Dequeue()
+            PrintPassing(passingData)
         End While
 
         Me.TextBoxNoise.Text = mDecoder.NoiseStatStr
@@ -1191,18 +1191,18 @@ Public Class FormMain
     End Sub
 
     Private Function CheckCapturedView1() As Boolean
-        Dim mScrollbar As VScrollBar = Nothing
+        Dim scrollbar As VScrollBar = Nothing
 
         For Each c As Control In DataGridView1.Controls
             If TypeOf c Is VScrollBar Then
-                mScrollbar = CType(c, VScrollBar)
+                scrollbar = CType(c, VScrollBar)
                 Exit For
             End If
         Next
 
         ' Capture is true only while the scroll bar holds the mouse, which means a drag is in
         ' progress.
-        If mScrollbar IsNot Nothing And mScrollbar.Capture = True Then
+        If scrollbar IsNot Nothing And scrollbar.Capture = True Then
             Return True
         Else
             Return False
@@ -1211,16 +1211,16 @@ Public Class FormMain
     End Function
 
     Private Function CheckCapturedView2() As Boolean
-        Dim mScrollbar As VScrollBar = Nothing
+        Dim scrollbar As VScrollBar = Nothing
 
         For Each c As Control In DataGridView2.Controls
             If TypeOf c Is VScrollBar Then
-                mScrollbar = CType(c, VScrollBar)
+                scrollbar = CType(c, VScrollBar)
                 Exit For
             End If
         Next
 
-        If mScrollbar IsNot Nothing And mScrollbar.Capture = True Then
+        If scrollbar IsNot Nothing And scrollbar.Capture = True Then
             Return True
         Else
             Return False
@@ -1229,16 +1229,16 @@ Public Class FormMain
     End Function
 
     Private Function CheckCapturedView3() As Boolean
-        Dim mScrollbar As VScrollBar = Nothing
+        Dim scrollbar As VScrollBar = Nothing
 
         For Each c As Control In DataGridView3.Controls
             If TypeOf c Is VScrollBar Then
-                mScrollbar = CType(c, VScrollBar)
+                scrollbar = CType(c, VScrollBar)
                 Exit For
             End If
         Next
 
-        If mScrollbar IsNot Nothing And mScrollbar.Capture = True Then
+        If scrollbar IsNot Nothing And scrollbar.Capture = True Then
             Return True
         Else
             Return False

@@ -301,9 +301,9 @@ Public Class CDecoder_Base
         Dim bestLap As Long = 999999
         Dim bestLapAt As Long = 0
         Dim contBest As Double = 999999
+        Dim lap1 As Double = 999999
         Dim lap2 As Double = 999999
         Dim lap3 As Double = 999999
-        Dim lap4 As Double = 999999
 
         For Each row As DataRow In GetTable(pCon, "select lap, session_time, lap_time, error_flg from session_d where session_id=@sessionid order by lap", "@sessionid", pSessionId).Rows
             laps = CLng(row("lap"))
@@ -317,10 +317,10 @@ Public Class CDecoder_Base
                     bestLapAt = laps
                 End If
 
-                lap4 = lap3
                 lap3 = lap2
-                lap2 = lapTime + If(lapOK, 0, 999999)
-                contBest = Math.Min(contBest, (lap2 + lap3 + lap4) / 3)
+                lap2 = lap1
+                lap1 = lapTime + If(lapOK, 0, 999999)
+                contBest = Math.Min(contBest, (lap1 + lap2 + lap3) / 3)
             End If
         Next
 
